@@ -25,7 +25,6 @@ Friend Module Ui
         Next
         Dim form As New Form1()
         form.Show()
-        Pump(Function() form.Focused OrElse Form.ActiveForm Is form, 1000)
         Return form
     End Function
 
