@@ -40,19 +40,22 @@ Friend Module NativeMethods
     ' Modifiers go down in the order named and come up in reverse, around the key's own down and up.
     Private Sub Press(ByVal proc As KeyboardLowLevelHook.HookProc, ByVal line As String)
         Dim names() As String = line.Trim().Split("+"c)
+        Dim keyName As String = names(names.Length - 1)
         Dim keysDown As New List(Of Keys)
-        For i As Integer = 0 To names.Length - 1
-            If i < names.Length - 1 AndAlso names(i) = "Alt" Then
+        For Each modifier As String In names.Take(names.Length - 1)
+            If modifier = "Alt" Then
                 keysDown.Add(Keys.LMenu)
-            ElseIf i < names.Length - 1 AndAlso names(i) = "Shift" Then
+            ElseIf modifier = "Shift" Then
                 keysDown.Add(Keys.LShiftKey)
-            ElseIf i = names.Length - 1 AndAlso [Enum].IsDefined(GetType(Keys), names(i)) Then
-                keysDown.Add(CType([Enum].Parse(GetType(Keys), names(i)), Keys))
             Else
-                Console.Error.WriteLine("Not a key: " & line)
-                Return
+                keyName = Nothing
             End If
         Next
+        If keyName Is Nothing OrElse Not [Enum].IsDefined(GetType(Keys), keyName) Then
+            Console.Error.WriteLine("Not a key: " & line)
+            Return
+        End If
+        keysDown.Add(CType([Enum].Parse(GetType(Keys), keyName), Keys))
         Dim alt As Boolean = False
         For Each key As Keys In keysDown
             If key = Keys.LMenu Then alt = True
