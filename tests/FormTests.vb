@@ -32,8 +32,9 @@ Public Class FormTests
             form.txt1.Text = "typed"
             Assert.True(Pump(Function() form.btnHide.Enabled, 8000))
             form.btnHide.PerformClick()
-            Assert.Equal("typed", New MySettings().myText1)
-            Assert.True(New MySettings().myEnabled1)
+            Dim saved As New MySettings()
+            Assert.Equal("typed", saved.myText1)
+            Assert.True(saved.myEnabled1)
             Assert.False(form.Visible)
             Assert.True(form.NotifyIcon1.Visible)
 
