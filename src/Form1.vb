@@ -60,8 +60,8 @@ Public Class Form1
                 If enables(i).Checked Then
                     ' An unchecked Alt or Shift box means that modifier is ignored, not that it
                     ' must be released.
-                    If (alts(i).Checked And CBool(e.Alt.ToString)) Or Not alts(i).Checked Then
-                        If (shifts(i).Checked And CBool(e.Shift.ToString)) Or Not shifts(i).Checked Then
+                    If (alts(i).Checked And e.Alt) Or Not alts(i).Checked Then
+                        If (shifts(i).Checked And e.Shift) Or Not shifts(i).Checked Then
                             ' Compares against the Keys name, for example "F9" or "PrintScreen";
                             ' "---" never matches. The loop does not stop at a hit, so every
                             ' enabled row matching the same key types its text.
