@@ -99,21 +99,21 @@ Public Class Form1
             ' early, so the arrays are filled here on first use.
             If objectsInitialed = False Then InitialArrays()
 
-            Dim ctrl As UShort = 0
+            Dim index As UShort = 0
             Dim chked As Boolean
-            If sender Is ckbxEnable1 Then ctrl = 0
-            If sender Is ckbxEnable2 Then ctrl = 1
-            If sender Is ckbxEnable3 Then ctrl = 2
-            If sender Is ckbxEnable4 Then ctrl = 3
-            If sender Is ckbxEnable5 Then ctrl = 4
+            If sender Is ckbxEnable1 Then index = 0
+            If sender Is ckbxEnable2 Then index = 1
+            If sender Is ckbxEnable3 Then index = 2
+            If sender Is ckbxEnable4 Then index = 3
+            If sender Is ckbxEnable5 Then index = 4
 
             ' Row controls start disabled in the designer; only a row whose enable box turns on
             ' gets its controls re-enabled.
-            chked = enables(ctrl).Checked
-            alts(ctrl).Enabled = chked
-            shifts(ctrl).Enabled = chked
-            cmbxs(ctrl).Enabled = chked
-            txts(ctrl).Enabled = chked
+            chked = enables(index).Checked
+            alts(index).Enabled = chked
+            shifts(index).Enabled = chked
+            cmbxs(index).Enabled = chked
+            txts(index).Enabled = chked
         Catch ex As Exception
             If My.Settings.myDebugMode Then MsgBox(ex.Message)
         End Try
